@@ -6,6 +6,13 @@ Public Class Form1
     ''' </summary>
     Dim adRange As Double
 
+    ' Card handle from Tpci107_OpenDevice, pending DO word, its 16 bits (bit 0 first) and the last
+    ' code sent to each DA channel.
+    Dim p107 As Integer
+    Dim p107DO As UShort
+    Dim p107DObits(15) As Byte
+    Dim p107da(3) As UShort
+
     ''' <summary>
     ''' Releases the device handle when the form closes.
     ''' </summary>
