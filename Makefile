@@ -2,7 +2,7 @@
 # make run: starts the program on the stand-in card.
 NUGET_PACKAGES ?= $(HOME)/.nuget/packages
 RUNNER = $(NUGET_PACKAGES)/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe
-TESTS = 001_RemoteIO/tests/bin/Debug/net48/RemoteIO.Tests.dll
+TESTS = 001_RemoteIO/tests/bin/Debug/net48/RemoteIO.Tests.dll 002_vbnet/tests/bin/Debug/net48/vbnet.Tests.dll
 export LD_LIBRARY_PATH := $(CURDIR)/stubs
 
 all: stubs/libTpci107dll.so
