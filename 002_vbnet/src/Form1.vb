@@ -83,8 +83,6 @@ Public Class Form1
         cbDA3Range.Items.Add("+ - 10V")
         cbDA3Range.SelectedIndex = 0
 
-        rbx4.Checked = True                  '4倍频 
-
         ' A return value of -1 means no card was found at index 0.
         p107 = Tpci107_OpenDevice(0)
         If p107 <> -1 Then
@@ -93,6 +91,8 @@ Public Class Form1
             msg.TextAlign = HorizontalAlignment.Center
             msg.Text = "*未找到设备*"
         End If
+
+        rbx4.Checked = True                  '4倍频 
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -354,6 +354,7 @@ Public Class Form1
             p107da(0) = CUShort(da0box.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Warnning")
+            Exit Sub
 
         End Try
         Tpci107_DA(p107, 0, p107da(0))
@@ -364,6 +365,7 @@ Public Class Form1
             p107da(1) = CUShort(da1box.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Warnning")
+            Exit Sub
 
         End Try
         Tpci107_DA(p107, 1, p107da(1))
@@ -374,6 +376,7 @@ Public Class Form1
             p107da(2) = CUShort(da2box.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Warnning")
+            Exit Sub
 
         End Try
         Tpci107_DA(p107, 2, p107da(2))
@@ -384,6 +387,7 @@ Public Class Form1
             p107da(3) = CUShort(da3box.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Warnning")
+            Exit Sub
 
         End Try
         Tpci107_DA(p107, 3, p107da(3))

@@ -146,7 +146,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub DaOutputWarnsOnBadTextAndResendsTheLastGoodCode()
+    Public Sub DaOutputWarnsOnBadTextAndSendsNothing()
         Start()
         form.da1box.Text = "1234"
         form.Button7.PerformClick()
@@ -164,7 +164,7 @@ Public Class Form1Tests
         form.Button7.PerformClick()
         closer.Dispose()
         Assert.True(warned)
-        Assert.Equal({"Tpci107_DA 0 1 1234", "Tpci107_DA 0 1 1234"}, Sent())
+        Assert.Equal({"Tpci107_DA 0 1 1234"}, Sent())
     End Sub
 
     <Fact>
