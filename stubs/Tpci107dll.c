@@ -77,17 +77,6 @@ void Tpci107_DA(int hDev, byte mCh, unsigned short mData)
     card_log("Tpci107_DA %d %d %d", hDev, mCh, mData);
 }
 
-/* Logs the mask, then channel=code for each chosen channel. */
-void Tpci107_synDA(int hDev, byte mChSel, unsigned short *mData)
-{
-    char codes[64] = "";
-    int n = 0;
-    for (byte i = 0; i < 4; i++)
-        if (mChSel >> i & 1)
-            n += sprintf(codes + n, " %d=%d", i, mData[i]);
-    card_log("Tpci107_synDA %d 0x%X%s", hDev, mChSel, codes);
-}
-
 void Tpci107_AD_Config(int hDev, byte mRange, byte mOsr, byte mCrc)
 {
     card_log("Tpci107_AD_Config %d %d %d %d", hDev, mRange, mOsr, mCrc);
@@ -95,19 +84,7 @@ void Tpci107_AD_Config(int hDev, byte mRange, byte mOsr, byte mCrc)
 
 unsigned short Tpci107_AD(int hDev, byte mCh) { return (unsigned short)item("TPCI107_AD", mCh); }
 
-void Tpci107_synAD(int hDev, byte mPair, unsigned short *mData)
-{
-    mData[0] = Tpci107_AD(hDev, 2 * mPair);
-    mData[1] = Tpci107_AD(hDev, 2 * mPair + 1);
-}
-
 void Tpci107_EcntMode(int hDev, byte mMode) { card_log("Tpci107_EcntMode %d 0x%X", hDev, mMode); }
-
-void Tpci107_EcntCls(int hDev, byte mCh)
-{
-    card_log("Tpci107_EcntCls %d %d", hDev, mCh);
-    cleared |= 1 << mCh;
-}
 
 int Tpci107_Ecnt(int hDev, byte mCh)
 {
@@ -118,18 +95,6 @@ void Tpci107_synEcntCls(int hDev, byte mChSel)
 {
     card_log("Tpci107_synEcntCls %d 0x%X", hDev, mChSel);
     cleared |= mChSel;
-}
-
-void Tpci107_synEcnt(int hDev, byte mChSel, int *mData)
-{
-    for (byte i = 0; i < 4; i++)
-        if (mChSel >> i & 1)
-            mData[i] = Tpci107_Ecnt(hDev, i);
-}
-
-void Tpci107_FreqRate(int hDev, byte mCh, byte mRate)
-{
-    card_log("Tpci107_FreqRate %d %d %d", hDev, mCh, mRate);
 }
 
 double Tpci107_Freq(int hDev, byte mCh) { return item("TPCI107_FREQ", mCh); }
